@@ -39,8 +39,8 @@ Public Class Form1
     Private Sub UpdateImage()
         vString = "v" & vBar.Value.ToString
         kString = "k" & kBar.Value.ToString
-        ' V and k run from 1 to 3, so V=2 and k=3 at 10x10 gives img\img_v2_k3_s1.png.
-        imgString = Application.StartupPath & "\img\img_" & vString & "_" & kString & "_" & scaleString & ".png"
+        ' V and k run from 1 to 3, so V=2 and k=3 at 10x10 gives img/img_v2_k3_s1.png.
+        imgString = Application.StartupPath & "/img/img_" & vString & "_" & kString & "_" & scaleString & ".png"
         ' FromFile throws if no file exists for this combination, and it keeps the file open while
         ' the image is shown.
         imgBox.Image = System.Drawing.Image.FromFile(imgString)
