@@ -40,7 +40,6 @@ Partial Class Form1
         'RadioButton1
         '
         Me.RadioButton1.AutoSize = True
-        Me.RadioButton1.Checked = True
         Me.RadioButton1.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RadioButton1.Location = New System.Drawing.Point(44, 67)
         Me.RadioButton1.Name = "RadioButton1"
@@ -167,6 +166,7 @@ Partial Class Form1
         CType(Me.vBar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.imgBox, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.kBar, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.RadioButton1.Checked = True
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
