@@ -42,8 +42,10 @@ Public Class Form1
         ' V and k run from 1 to 3, so V=2 and k=3 at 10x10 gives img/img_v2_k3_s1.png.
         imgString = Application.StartupPath & "/img/img_" & vString & "_" & kString & "_" & scaleString & ".png"
         ' FromFile throws if no file exists for this combination, and it keeps the file open while
-        ' the image is shown.
+        ' the image is shown, so the image it replaces is disposed.
+        Dim oldImage As Image = imgBox.Image
         imgBox.Image = System.Drawing.Image.FromFile(imgString)
+        oldImage?.Dispose()
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
